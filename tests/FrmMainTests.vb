@@ -1,0 +1,89 @@
+Imports 语数英理化生小知识
+
+Public Class FrmMainTests
+    Implements IDisposable
+
+    Const InstallWarning = "您可能没有经过正确安装就使用程序"
+    ReadOnly AppCheck As String = Path.Combine(Here, "AppCheck")
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        CloseAll()
+        File.Delete(AppCheck)
+    End Sub
+
+    ''' <summary>Shows a new FrmMain, answering its start-up dialogs, as My.Application starts it.</summary>
+    Private Function Start(ByRef dialogs As List(Of String), ParamArray replies As String()) As FrmMain
+        AsEntry(GetType(FrmMain).Assembly)
+        Dim form As New FrmMain()
+        dialogs = Answer(Sub() form.Show(), replies)
+        Return form
+    End Function
+
+    <Fact>
+    Public Sub StartWithoutAppCheckAsksInstallWarningAndOkKeepsItOpen()
+        Dim dialogs As List(Of String) = Nothing
+        Dim form = Start(dialogs, "OK", "OK")
+        Assert.StartsWith("警告|" & InstallWarning, dialogs(0))
+        Assert.True(form.Visible)
+        Assert.EndsWith("菜单中选择一个科目和要学习的内容。", Find(Of TextBox)(form, "TxtShow").Text)
+    End Sub
+
+    <Fact>
+    Public Sub StartWithOtherAppCheckAsksTheSameAndCancelCloses()
+        File.WriteAllText(AppCheck, "another value", Text.Encoding.Unicode)
+        Dim dialogs As List(Of String) = Nothing
+        Dim form = Start(dialogs, "Cancel", "OK")
+        Assert.StartsWith("警告|" & InstallWarning, dialogs(0))
+        Assert.False(form.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub StartWarnsOnlyWhenResourcesFolderIsMissing()
+        Dim resources = Path.Combine(Here, "Resources")
+        Dim aside = resources & ".aside"
+        Directory.CreateDirectory(resources)
+        Directory.Move(resources, aside)
+        Dim dialogs As List(Of String) = Nothing
+        Try
+            Start(dialogs, "OK", "OK")
+        Finally
+            Directory.Move(aside, resources)
+        End Try
+        Assert.Equal("警告|未发现资源文件，仅可以使用小工具！", dialogs(1))
+        CloseAll()
+        Start(dialogs, "OK", "OK")
+        Assert.Single(dialogs)
+    End Sub
+
+    <Fact>
+    Public Sub FontSliderSetsTextFontSize()
+        Dim dialogs As List(Of String) = Nothing
+        Dim form = Start(dialogs, "OK", "OK")
+        Dim slider = Find(Of TrackBar)(form, "FontSize")
+        slider.Value = 24
+        Raise(slider, "Scroll")
+        Assert.Equal(24.0F, Find(Of TextBox)(form, "TxtShow").Font.Size)
+    End Sub
+
+    <Fact>
+    Public Sub AboutShowsCopyrightMessage()
+        Dim dialogs As List(Of String) = Nothing
+        Dim form = Start(dialogs, "OK", "OK")
+        dialogs = Answer(Sub() Raise(Find(Of Label)(form, "LbAbout"), "Click"))
+        Assert.StartsWith("版权信息|此程序所有权归开发者所有", Assert.Single(dialogs))
+    End Sub
+
+    <Fact>
+    Public Sub ToolsMenuOpensEachToolOnceAndReusesIt()
+        Dim dialogs As List(Of String) = Nothing
+        Dim form = Start(dialogs, "OK", "OK")
+        For Each pair In {({"解方程工具ToolStripMenuItem", "SolveEquation"}), ({"绘制常用函数ToolStripMenuItem", "DrawImg"})}
+            Dim item = Find(Of ToolStripMenuItem)(form, pair(0))
+            item.PerformClick()
+            Dim first = OpenForm(pair(1))
+            Assert.NotNull(first)
+            item.PerformClick()
+            Assert.Same(first, OpenForm(pair(1)))
+        Next
+    End Sub
+End Class
