@@ -86,4 +86,50 @@ Public Class FrmMainTests
             Assert.Same(first, OpenForm(pair(1)))
         Next
     End Sub
+
+    ''' <summary>The menu items that read a study text: all leaves but the 小工具 tools.</summary>
+    Private Function TextItems(form As FrmMain) As ToolStripMenuItem()
+        Dim tools = Find(Of ToolStripMenuItem)(form, "小工具ToolStripMenuItem").DropDownItems.Cast(Of ToolStripItem)
+        Return MenuItems(form).Where(Function(i) i.DropDownItems.Count = 0 AndAlso Not tools.Contains(i)).ToArray()
+    End Function
+
+    Private Function StudyText(name As String) As String
+        Return Directory.EnumerateFiles(Path.Combine(Here, "Resources"), "*", SearchOption.AllDirectories).Single(Function(f) Path.GetFileName(f) = name)
+    End Function
+
+    <Fact>
+    Public Sub EveryMenuItemShowsItsOwnStudyText()
+        Dim dialogs As List(Of String) = Nothing
+        Dim form = Start(dialogs, "OK")
+        Dim items = TextItems(form)
+        Assert.Equal(54, items.Length)
+        For Each item In items
+            item.PerformClick()
+            Assert.Equal(File.ReadAllText(StudyText(item.Text), Text.Encoding.Unicode), Find(Of TextBox)(form, "TxtShow").Text)
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub MissingStudyTextShowsReadTextMessage()
+        Dim dialogs As List(Of String) = Nothing
+        Dim form = Start(dialogs, "OK")
+        Dim item = TextItems(form).First()
+        Dim text = StudyText(item.Text)
+        File.Move(text, text & ".aside")
+        Try
+            item.PerformClick()
+        Finally
+            File.Move(text & ".aside", text)
+        End Try
+        Assert.Equal("所选文件已不存在，请重新安装程序或者还原资源文件！", Find(Of TextBox)(form, "TxtShow").Text)
+    End Sub
+
+    <Fact>
+    Public Sub CopyButtonPutsShownTextOnClipboard()
+        Dim dialogs As List(Of String) = Nothing
+        Dim form = Start(dialogs, "OK")
+        TextItems(form).Last().PerformClick()
+        Find(Of Button)(form, "CTCLIPBOARD").PerformClick()
+        Assert.Equal(Find(Of TextBox)(form, "TxtShow").Text, Clipboard.GetText())
+    End Sub
 End Class
