@@ -1,5 +1,3 @@
-Imports 语数英理化生小知识
-
 ''' <summary>The equation solver as the study program opens it: 数学 → 小工具 → 解方程工具.</summary>
 Public Class SolveEquationTests
     Implements IDisposable
@@ -7,11 +5,7 @@ Public Class SolveEquationTests
     ReadOnly Solver As Form
 
     Public Sub New()
-        AsEntry(GetType(FrmMain).Assembly)
-        Dim main As New FrmMain()
-        Answer(Sub() main.Show(), "OK", "OK")
-        Find(Of ToolStripMenuItem)(main, "解方程工具ToolStripMenuItem").PerformClick()
-        Solver = OpenForm("SolveEquation")
+        Solver = OpenTool("解方程工具ToolStripMenuItem", "SolveEquation")
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose

@@ -66,9 +66,21 @@ Module Ui
     End Function
 
     ''' <summary>Raises a control's own event through its protected On... method, as user input does.</summary>
-    Sub Raise(control As Control, eventName As String)
-        control.GetType().GetMethod("On" & eventName, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {GetType(EventArgs)}, Nothing).Invoke(control, {EventArgs.Empty})
+    Sub Raise(control As Control, eventName As String, Optional args As EventArgs = Nothing)
+        control.GetType().GetMethod("On" & eventName, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(control, {If(args, EventArgs.Empty)})
     End Sub
+
+    ''' <summary>
+    ''' Starts the study program's FrmMain, answering its start-up dialogs with OK, and opens the
+    ''' tool window that its 小工具 menu item opens.
+    ''' </summary>
+    Function OpenTool(item As String, name As String) As Form
+        AsEntry(GetType(语数英理化生小知识.FrmMain).Assembly)
+        Dim main As New 语数英理化生小知识.FrmMain()
+        Answer(Sub() main.Show(), "OK", "OK")
+        Find(Of ToolStripMenuItem)(main, item).PerformClick()
+        Return OpenForm(name)
+    End Function
 
     ''' <summary>The open window of the given type, as the program's own code opened it.</summary>
     Function OpenForm(name As String) As Form

@@ -298,7 +298,7 @@ Public Class DrawImg
             k = InputBox("请输入kx+b中的k", "请输入斜率", "")
         End While
         Dim b As Single = InputBox("请输入kx+b中的b", "请输入截距", "")
-        While Not (k <= 0 Or k > 0)
+        While Not (b <= 0 Or b > 0)
             b = InputBox("请输入kx+b中的b", "请输入截距", "")
         End While
         Dim x_1, y_1 As Single
@@ -599,8 +599,8 @@ Public Class DrawImg
     Private Sub ImgInver_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ImgInver.Click
         Dim n As Single
         Dim k As Single = InputBox("请输入b/(k(x-n))的系数k", "请输入系数", "")
-        While Not (n <= 0 Or n > 0)
-            n = InputBox("请输入b/(k(x-n))的系数k", "请输入系数", "")
+        While Not (k <= 0 Or k > 0)
+            k = InputBox("请输入b/(k(x-n))的系数k", "请输入系数", "")
         End While
         Dim b As Single = InputBox("请输入b/(k(x-n))的常数b", "请输入常数", "")
         While Not (b <= 0 Or b > 0)
