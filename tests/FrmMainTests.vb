@@ -11,18 +11,10 @@ Public Class FrmMainTests
         File.Delete(AppCheck)
     End Sub
 
-    ''' <summary>Shows a new FrmMain, answering its start-up dialogs, as My.Application starts it.</summary>
-    Private Function Start(ByRef dialogs As List(Of String), ParamArray replies As String()) As FrmMain
-        AsEntry(GetType(FrmMain).Assembly)
-        Dim form As New FrmMain()
-        dialogs = Answer(Sub() form.Show(), replies)
-        Return form
-    End Function
-
     <Fact>
     Public Sub StartWithoutAppCheckAsksInstallWarningAndOkKeepsItOpen()
         Dim dialogs As List(Of String) = Nothing
-        Dim form = Start(dialogs, "OK", "OK")
+        Dim form = StartStudy(dialogs, "OK", "OK")
         Assert.StartsWith("警告|" & InstallWarning, dialogs(0))
         Assert.True(form.Visible)
         Assert.EndsWith("菜单中选择一个科目和要学习的内容。", Find(Of TextBox)(form, "TxtShow").Text)
@@ -32,7 +24,7 @@ Public Class FrmMainTests
     Public Sub StartWithOtherAppCheckAsksTheSameAndCancelCloses()
         File.WriteAllText(AppCheck, "another value", Text.Encoding.Unicode)
         Dim dialogs As List(Of String) = Nothing
-        Dim form = Start(dialogs, "Cancel", "OK")
+        Dim form = StartStudy(dialogs, "Cancel", "OK")
         Assert.StartsWith("警告|" & InstallWarning, dialogs(0))
         Assert.False(form.Visible)
     End Sub
@@ -45,20 +37,20 @@ Public Class FrmMainTests
         Directory.Move(resources, aside)
         Dim dialogs As List(Of String) = Nothing
         Try
-            Start(dialogs, "OK", "OK")
+            StartStudy(dialogs, "OK", "OK")
         Finally
             Directory.Move(aside, resources)
         End Try
         Assert.Equal("警告|未发现资源文件，仅可以使用小工具！", dialogs(1))
         CloseAll()
-        Start(dialogs, "OK", "OK")
+        StartStudy(dialogs, "OK", "OK")
         Assert.Single(dialogs)
     End Sub
 
     <Fact>
     Public Sub FontSliderSetsTextFontSize()
         Dim dialogs As List(Of String) = Nothing
-        Dim form = Start(dialogs, "OK", "OK")
+        Dim form = StartStudy(dialogs, "OK", "OK")
         Dim slider = Find(Of TrackBar)(form, "FontSize")
         slider.Value = 24
         Raise(slider, "Scroll")
@@ -68,7 +60,7 @@ Public Class FrmMainTests
     <Fact>
     Public Sub AboutShowsCopyrightMessage()
         Dim dialogs As List(Of String) = Nothing
-        Dim form = Start(dialogs, "OK", "OK")
+        Dim form = StartStudy(dialogs, "OK", "OK")
         dialogs = Answer(Sub() Raise(Find(Of Label)(form, "LbAbout"), "Click"))
         Assert.StartsWith("版权信息|此程序所有权归开发者所有", Assert.Single(dialogs))
     End Sub
@@ -76,7 +68,7 @@ Public Class FrmMainTests
     <Fact>
     Public Sub ToolsMenuOpensEachToolOnceAndReusesIt()
         Dim dialogs As List(Of String) = Nothing
-        Dim form = Start(dialogs, "OK", "OK")
+        Dim form = StartStudy(dialogs, "OK", "OK")
         For Each pair In {({"解方程工具ToolStripMenuItem", "SolveEquation"}), ({"绘制常用函数ToolStripMenuItem", "DrawImg"})}
             Dim item = Find(Of ToolStripMenuItem)(form, pair(0))
             item.PerformClick()
@@ -100,7 +92,7 @@ Public Class FrmMainTests
     <Fact>
     Public Sub EveryMenuItemShowsItsOwnStudyText()
         Dim dialogs As List(Of String) = Nothing
-        Dim form = Start(dialogs, "OK")
+        Dim form = StartStudy(dialogs, "OK")
         Dim items = TextItems(form)
         Assert.Equal(54, items.Length)
         For Each item In items
@@ -112,7 +104,7 @@ Public Class FrmMainTests
     <Fact>
     Public Sub MissingStudyTextShowsReadTextMessage()
         Dim dialogs As List(Of String) = Nothing
-        Dim form = Start(dialogs, "OK")
+        Dim form = StartStudy(dialogs, "OK")
         Dim item = TextItems(form).First()
         Dim text = StudyText(item.Text)
         File.Move(text, text & ".aside")
@@ -127,7 +119,7 @@ Public Class FrmMainTests
     <Fact>
     Public Sub CopyButtonPutsShownTextOnClipboard()
         Dim dialogs As List(Of String) = Nothing
-        Dim form = Start(dialogs, "OK")
+        Dim form = StartStudy(dialogs, "OK")
         TextItems(form).Last().PerformClick()
         Find(Of Button)(form, "CTCLIPBOARD").PerformClick()
         Assert.Equal(Find(Of TextBox)(form, "TxtShow").Text, Clipboard.GetText())

@@ -75,11 +75,17 @@ Module Ui
     ''' tool window that its 小工具 menu item opens.
     ''' </summary>
     Function OpenTool(item As String, name As String) As Form
-        AsEntry(GetType(语数英理化生小知识.FrmMain).Assembly)
-        Dim main As New 语数英理化生小知识.FrmMain()
-        Answer(Sub() main.Show(), "OK", "OK")
-        Find(Of ToolStripMenuItem)(main, item).PerformClick()
+        Dim dialogs As List(Of String) = Nothing
+        Find(Of ToolStripMenuItem)(StartStudy(dialogs, "OK", "OK"), item).PerformClick()
         Return OpenForm(name)
+    End Function
+
+    ''' <summary>Shows a new FrmMain, answering its start-up dialogs, as My.Application starts it.</summary>
+    Function StartStudy(ByRef dialogs As List(Of String), ParamArray replies As String()) As 语数英理化生小知识.FrmMain
+        AsEntry(GetType(语数英理化生小知识.FrmMain).Assembly)
+        Dim form As New 语数英理化生小知识.FrmMain()
+        dialogs = Answer(Sub() form.Show(), replies)
+        Return form
     End Function
 
     ''' <summary>The open window of the given type, as the program's own code opened it.</summary>
