@@ -85,6 +85,15 @@ Public Class DrawImgTests
     End Sub
 
     <Fact>
+    Public Sub HyperbolaWithAxisYHasAsymptotesBOverA()
+        Assert.False(IsBlack(Shot(), 330, 255))
+        Draw("ImgDouzig", "y", "1", "2")
+        Dim image = Shot()
+        Assert.True(IsBlack(image, 330, 255))
+        Assert.False(IsBlack(image, 330, 278))
+    End Sub
+
+    <Fact>
     Public Sub TitleFollowsMouseBelowGroupBox()
         Raise(Plot, "MouseMove", New MouseEventArgs(MouseButtons.None, 0, 330, 310, 0))
         Assert.Equal("绘制常用函数或方程图像( 1, 1)", Plot.Text)

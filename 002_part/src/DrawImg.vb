@@ -501,9 +501,9 @@ Public Class DrawImg
             While x_1 <= 25
                 ' This root is always real, so the curve spans the full width and is mirrored
                 ' below the x axis.
-                y_1 = -((((a ^ 2) * ((x_1 - 10) ^ 2) / (b ^ 2)) + (b ^ 2)) ^ (1 / 2))
+                y_1 = -((((b ^ 2) * ((x_1 - 10) ^ 2) / (a ^ 2)) + (b ^ 2)) ^ (1 / 2))
                 xx_1 = x_1 + 0.001
-                yy_1 = -((((a ^ 2) * ((xx_1 - 10) ^ 2) / (b ^ 2)) + (b ^ 2)) ^ (1 / 2))
+                yy_1 = -((((b ^ 2) * ((xx_1 - 10) ^ 2) / (a ^ 2)) + (b ^ 2)) ^ (1 / 2))
                 x_1 = x_1 + 0.001
                 Me.CreateGraphics().DrawLine(Pens.Black, 30 * x_1, 30 * y_1 + 340, 30 * xx_1, 30 * yy_1 + 340)
                 Me.CreateGraphics().DrawLine(Pens.Black, 30 * x_1, 30 * (-y_1) + 340, 30 * xx_1, 30 * (-yy_1) + 340)
