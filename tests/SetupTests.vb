@@ -38,8 +38,10 @@ Public Class SetupTests
     End Sub
 
     <Fact>
-    Public Sub InstallCopiesProgramTextsAndAppCheckIntoNewFolder()
-        Assert.Empty(Start(Target))
+    Public Sub InstallCopiesProgramTextsAndAppCheckIntoTypedFolder()
+        Dim shownFirst = Path.Combine(Root, "default")
+        Assert.Empty(Start(shownFirst))
+        Find(Of TextBox)(Form, "TxtUrl").Text = Target
         Find(Of CheckBox)(Form, "CkStart").Checked = False
         Assert.Equal({"Setup|程序已经安装到 " & Target & " 文件夹"}, Click("BtnInstall"))
         Assert.True(Form.IsDisposed)
@@ -47,6 +49,7 @@ Public Class SetupTests
         Assert.Equal(File.ReadAllBytes(Path.Combine(Here, "语数英理化生小知识.exe")), File.ReadAllBytes(Path.Combine(Target, "语数英理化生小知识.exe")))
         Assert.Equal("73e28c71k37", New 语数英理化生小知识.FrmMain().ReadText(Path.Combine(Target, "AppCheck")))
         Assert.Empty(Started(Target))
+        Assert.False(Directory.Exists(shownFirst))
     End Sub
 
     <Fact>

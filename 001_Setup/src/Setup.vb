@@ -11,6 +11,7 @@ Public Class Setup
     End Sub
     Dim Path As String
     Private Sub BtnInstall_Click(sender As Object, e As EventArgs) Handles BtnInstall.Click
+        Path = TxtUrl.Text
         If My.Computer.FileSystem.DirectoryExists(Path) Then
             If MsgBox("当前位置已存在程序数据，确认重新安装吗？", MsgBoxStyle.OkCancel, "注意") = MsgBoxResult.Ok Then
                 ' Reinstalling removes everything under Path before copying.
@@ -43,8 +44,8 @@ Public Class Setup
     End Sub
 
     Private Sub Setup_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        ' Path starts from the text box's default. After this, only BtnDir changes Path, and typed
-        ' edits are not read.
+        ' Path starts from the text box's default. BtnInstall reads the box again, so a typed
+        ' folder is the one installed to.
         Path = TxtUrl.Text
         If My.Computer.FileSystem.DirectoryExists(Path) Then
             Select Case MsgBox("目录‘C:\语数英理化生小知识’已存在程序数据，确认重新安装吗？", MsgBoxStyle.OkCancel, "注意")
