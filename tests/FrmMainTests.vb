@@ -117,11 +117,23 @@ Public Class FrmMainTests
     End Sub
 
     <Fact>
-    Public Sub CopyButtonPutsShownTextOnClipboard()
+    Public Sub CopyButtonPutsShownTextOnClipboardAndPassesOverEmptyText()
         Dim dialogs As List(Of String) = Nothing
         Dim form = StartStudy(dialogs, "OK")
-        TextItems(form).Last().PerformClick()
+        Dim item = TextItems(form).Last()
+        item.PerformClick()
         Find(Of Button)(form, "CTCLIPBOARD").PerformClick()
         Assert.Equal(Find(Of TextBox)(form, "TxtShow").Text, Clipboard.GetText())
+        Dim text = StudyText(item.Text)
+        File.Move(text, text & ".aside")
+        Try
+            File.WriteAllText(text, "")
+            item.PerformClick()
+            Find(Of Button)(form, "CTCLIPBOARD").PerformClick()
+        Finally
+            File.Delete(text)
+            File.Move(text & ".aside", text)
+        End Try
+        Assert.Equal("", Find(Of TextBox)(form, "TxtShow").Text)
     End Sub
 End Class

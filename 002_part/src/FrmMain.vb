@@ -254,10 +254,9 @@ Public Class FrmMain
     End Sub
 
     Private Sub CTCLIPBOARD_Click(sender As Object, e As EventArgs) Handles CTCLIPBOARD.Click
-        ' Clipboard.SetText rejects an empty string, so this relies on TxtShow holding some text.
-        ' After any menu click it does, because ReadText returns either file content or its
-        ' message.
-        My.Computer.Clipboard.SetText(TxtShow.Text)
+        ' Clipboard.SetText rejects an empty string, which an empty study file leaves in TxtShow,
+        ' so nothing is copied then.
+        If TxtShow.Text <> "" Then My.Computer.Clipboard.SetText(TxtShow.Text)
     End Sub
 
     Private Sub FontSize_Scroll(sender As Object, e As EventArgs) Handles FontSize.Scroll
