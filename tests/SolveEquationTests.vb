@@ -45,7 +45,7 @@ Public Class SolveEquationTests
     End Sub
 
     <Fact>
-    Public Sub Solve2SolvesLinearPairAndWarnsOnAllZero()
+    Public Sub Solve2SolvesLinearPairAndWarnsOnParallelAndAllZero()
         Dim boxes = {"Txtx1", "Txty1", "TxtConst1", "Txtx2", "Txty2", "TxtConst2"}
         Dim values = {"1", "1", "3", "1", "-1", "1"}
         For i = 0 To 5
@@ -54,6 +54,10 @@ Public Class SolveEquationTests
         Assert.Empty(Answer(Sub() Find(Of Button)(Solver, "BtnSolve2").PerformClick()))
         Assert.Equal(" 2", Shown("TxtResultx"))
         Assert.Equal(" 1", Shown("TxtResulty"))
+        Find(Of TextBox)(Solver, "Txtx2").Text = "2"
+        Find(Of TextBox)(Solver, "Txty2").Text = "2"
+        Assert.Equal({"语数英理化生小知识|方程组没有唯一解！"}, Answer(Sub() Find(Of Button)(Solver, "BtnSolve2").PerformClick()))
+        Assert.Equal("", Shown("TxtResulty"))
         For Each box In boxes
             Find(Of TextBox)(Solver, box).Text = "0"
         Next

@@ -54,6 +54,8 @@ Public Class SolveEquation
             MsgBox("不能x,y与常数的系数都相等或者为0！")
         ElseIf Val(Txtx1.Text) = 0 And Val(Txtx2.Text) = 0 And (Val(Txty1.Text) = 0 And Val(Txty2.Text) = 0) And (Val(TxtConst1.Text) = 0 And Val(TxtConst2.Text) = 0) Then
             MsgBox("数据不能全部为0！")
+        ElseIf Txtx1Num * Txty2Num - Txtx2Num * Txty1Num = 0 Then
+            MsgBox("方程组没有唯一解！")
         Else
             ' Cramer's rule for x1*x+y1*y=c1 and x2*x+y2*y=c2. For example, x+y=3 and x-y=1 give
             ' x=4/2=2 and y=-2/-2=1.
