@@ -102,8 +102,11 @@ Public Class DrawImgTests
     End Sub
 
     <Fact>
-    Public Sub NaNCoefficientIsAskedAgain()
+    Public Sub NaNTextOrCancelledCoefficientIsAskedAgain()
         Assert.Equal(3, Draw("ImgOnce", "2", "NaN", "1").Count)
+        Assert.True(IsBlack(Shot(), 330, 250))
+        Find(Of Button)(Plot, "BtnClear").PerformClick()
+        Assert.Equal(4, Answer(Sub() Raise(Find(Of Label)(Plot, "ImgOnce"), "Click"), "OK:abc", "Cancel", "OK:2", "OK:1").Count)
         Assert.True(IsBlack(Shot(), 330, 250))
         Find(Of Button)(Plot, "BtnClear").PerformClick()
         Assert.Equal(4, Draw("ImgInver", "NaN", "1", "1", "0").Count)
