@@ -262,11 +262,9 @@ Public Class FrmMain
     Private Sub FontSize_Scroll(sender As Object, e As EventArgs) Handles FontSize.Scroll
         ' The designer limits the slider to 8..72 and starts it at 10, matching TxtShow's initial
         ' 10 pt font. Moving it to 24 gives a 24 pt font.
-        Dim Value% = FontSize.Value
         ' "宋体" is named explicitly so that resizing keeps the same face the designer set on
         ' TxtShow.
-        Dim Font As New Font("宋体", Value)
-        TxtShow.Font = Font
+        TxtShow.Font = New Font("宋体", FontSize.Value)
     End Sub
 
     Private Sub LbAbout_Click(sender As Object, e As EventArgs) Handles LbAbout.Click
@@ -350,8 +348,7 @@ Public Class FrmMain
         ' Resource files are decoded as UTF-16 little-endian. A file saved as UTF-8 or GBK shows
         ' as garbled text rather than failing, so any new or replaced resource has to be saved in
         ' that encoding.
-        Dim FileStr As String = My.Computer.FileSystem.ReadAllText(FilePath, Encoding.Unicode)
-        Return FileStr
+        Return My.Computer.FileSystem.ReadAllText(FilePath, Encoding.Unicode)
     End Function
 
     Private Sub 绘制常用函数ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 绘制常用函数ToolStripMenuItem.Click
